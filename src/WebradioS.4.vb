@@ -1,0 +1,4 @@
+Partial Public Class WebradioS
+    Inherits System.Windows.Forms.Form
+
+End Class
