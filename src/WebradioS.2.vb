@@ -5,7 +5,7 @@ Partial Public Class WebradioS
     Private Autogrösse As Boolean = False
     Private RadioLinkReader As New System.Windows.Forms.TextBox
     Private ByRenameStartblocker As Boolean = False
-    Private Radioinformation As String = ""
+    Friend Radioinformation As String = ""
     Private NoInternet As Byte = 0
 
     Public Sub New()
