@@ -260,12 +260,13 @@ Partial Public Class WebradioS
     Private Sub Play_Stop_Musikplay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Play_Stop_Musikplay.Click
         Try
 
-            ' Only the button is switched here, not PlayStopToolStripMenuItem, so the two can show
-            ' different states after this handler.
+            ' The button and PlayStopToolStripMenuItem are switched together, so both show one state.
             If Auslesen1.ForeColor = Color.Lime Then
                 Play_Stop_Musikplay.BackColor = System.Drawing.Color.Green
+                PlayStopToolStripMenuItem.BackColor = Color.Green
                 Play_Stop_Musikplay.ForeColor = System.Drawing.Color.Gold
                 Play_Stop_Musikplay.Text = "Play"
+                PlayStopToolStripMenuItem.Text = "Play"
                 ' This capitalises the first letter of the media name, so "station" becomes
                 ' "Station". An empty name makes Chars(0) throw, and the Catch below swallows it.
                 ' The button then already reads "Play", but the label stays Lime and the stream is
@@ -279,8 +280,10 @@ Partial Public Class WebradioS
 
             ElseIf Auslesen1.ForeColor = Color.Yellow Or Auslesen1.ForeColor = Color.Red Then
                 Play_Stop_Musikplay.BackColor = System.Drawing.Color.Red
+                PlayStopToolStripMenuItem.BackColor = Color.Red
                 Play_Stop_Musikplay.ForeColor = System.Drawing.Color.Gold
                 Play_Stop_Musikplay.Text = "Pause"
+                PlayStopToolStripMenuItem.Text = "Pause"
                 ErrorAuslesen.Visible = False
                 Auslesen1.ForeColor = Color.Lime
                 Auslesen2.Visible = True
@@ -296,8 +299,6 @@ Partial Public Class WebradioS
 
     Private Sub PlayStopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayStopToolStripMenuItem.Click
         ' This handler acts only when the button and the menu item show the same text and colour.
-        ' If they differ, for instance after Play_Stop_Musikplay_Click changed only the button,
-        ' neither branch runs and the click does nothing.
         If Play_Stop_Musikplay.Text = "Pause" And Play_Stop_Musikplay.BackColor = Color.Red And PlayStopToolStripMenuItem.Text = "Pause" And PlayStopToolStripMenuItem.BackColor = Color.Red Then
             Play_Stop_Musikplay.Text = "Play"
             PlayStopToolStripMenuItem.Text = "Play"
@@ -360,11 +361,11 @@ Partial Public Class WebradioS
     End Sub
 
     ''' <summary>
-    ''' Unlike the double-click, this shows the form without a taskbar entry.
+    ''' Like the double-click, this shows the form with its taskbar entry.
     ''' </summary>
     Private Sub ÖffnenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖffnenToolStripMenuItem.Click
         Me.Show()
-        Me.ShowInTaskbar = False
+        Me.ShowInTaskbar = True
         Me.System_Tray.Visible = False
     End Sub
 

@@ -48,7 +48,7 @@ Partial Public Class WebradioS
         End Try
     End Sub
 
-    Private Sub AxWindowsMediaPlayer1_MediaError(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent)
+    Private Sub AxWindowsMediaPlayer1_MediaError(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles AxRadioPlayer1.MediaError
         ' The message is set only while the label is hidden, so repeated errors do not reset its
         ' blink colour.
         If ErrorAuslesen.Visible = False Then
@@ -223,6 +223,7 @@ Partial Public Class WebradioS
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayStopRadioTimer.Tick
 
         Radiostatus = vbCrLf & AxRadioPlayer1.status & vbCrLf
+        Label9.Text = Radiostatus
 
         ' TimeSpan.ToString adds fractional seconds when they are not zero. For example, 65.5 s
         ' gives "00:01:05.5000000", which the split below cuts to "00:01:05".
@@ -269,7 +270,8 @@ Partial Public Class WebradioS
         Else
             If Auslesen1.Text <> "" Or Auslesen1.Text <> "Bitte zuerst ein Radiosender auswählen zum Starten!!!" Then
                 Play_Stop_Musikplay.Enabled = True
-                ErrorAuslesen.Text = ""
+                ' Only the prompt is cleared, so a connection error stays readable.
+                If ErrorAuslesen.Text = "Radiosender bitte auswählen!" Then ErrorAuslesen.Text = ""
             End If
 
         End If
