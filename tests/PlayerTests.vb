@@ -36,7 +36,140 @@ Class PlayerTests
 
 End Class
 
-Class TrayTests
+Class SpendeTests
+
+    ' Job 9: Spende plays Test.wav from the working folder and the program goes on running.
+    Public Shared Sub SpendePlaysTestWav()
+        Dim form = StartForm()
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Test.wav"), "Test.wav")
+        form.Spende.PerformClick()
+        Pump(1500)
+        Check(form.Visible, "still running")
+    End Sub
+
+End Class
+
+Class StationTests
+
+    ' Job 2: a preset station starts, shows Pause in red on the button and the tray item, and is saved.
+    Public Shared Sub PresetStationStartsAndIsSaved()
+        Dim form = StartForm()
+        form.Button4.PerformClick()
+        Equal("http://178.77.68.184:8000/", form.AxRadioPlayer1.URL, "player URL")
+        For Each shown As Object In {form.Play_Stop_Musikplay, form.PlayStopToolStripMenuItem}
+            Equal("Pause", shown.Text, "text")
+            Equal(Color.Red, shown.BackColor, "colour")
+        Next
+        Equal("FANTASTIC-RADIO.", form.Auslesen2.Text, "station line")
+        Global.WebradioS.My.MySettings.Default.Reload()
+        Equal("http://178.77.68.184:8000/", Global.WebradioS.My.MySettings.Default.Save2, "Save2")
+        Equal("Das Webradio empfängt gerade den Radiosender", Global.WebradioS.My.MySettings.Default.Save3, "Save3")
+        Equal("FANTASTIC-RADIO.", Global.WebradioS.My.MySettings.Default.Save4, "Save4")
+        WaitFor(Function() form.AxRadioPlayer1.status.StartsWith("Wiedergabe von"), "stream opened through the proxy")
+    End Sub
+
+    ' Only a lime, yellow or red status allows a station change.
+    Public Shared Sub PresetStationIgnoredInOtherState()
+        Dim form = StartForm()
+        form.Auslesen1.ForeColor = Color.Gold
+        form.Button4.PerformClick()
+        Equal("", form.AxRadioPlayer1.URL, "player URL")
+        Equal("Play", form.Play_Stop_Musikplay.Text, "play button")
+    End Sub
+
+    ' Job 7: Play with no station chosen asks for one and is disabled.
+    Public Shared Sub PlayWithoutStationAsksForOne()
+        Dim form = StartForm()
+        form.Auslesen1.Text = ""
+        Pump(100)
+        Check(Not form.Play_Stop_Musikplay.Enabled, "Play disabled")
+        Check(form.ErrorAuslesen.Visible And form.ErrorAuslesen.Text = "Radiosender bitte auswählen!", "prompt: " & form.ErrorAuslesen.Text)
+    End Sub
+
+    ' Job 8: Info shows the stream's title and bitrate beside the main window; a second click closes it.
+    Public Shared Sub InfoWindowShowsStreamBeside()
+        Dim form = StartForm()
+        form.Button4.PerformClick()
+        WaitFor(Function() form.AxRadioPlayer1.status.StartsWith("Wiedergabe von"), "playing")
+        form.Button35.PerformClick()
+        Dim info = Global.WebradioS.My.MyProject.Forms.RadioplayerInformationen
+        WaitFor(Function() info.Senderinformation.Text.Contains("Title: Testtitle"), "title: " & info.Senderinformation.Text)
+        Check(info.Senderinformation.Text.Contains("Bitrate: 128 kbps"), "bitrate: " & info.Senderinformation.Text)
+        Equal(form.Left - 412, info.Left, "left")
+        Equal(form.Top, info.Top, "top")
+        form.Button35.PerformClick()
+        Check(Not info.Visible, "closed")
+    End Sub
+
+    ' Job 7: the red lamp blinks while no stream information arrives and stays lit once it does.
+    Public Shared Sub RedLampBlinksUntilInformationArrives()
+        Dim form = StartForm()
+        WebRequest.DefaultWebProxy = Nothing
+        form.TextBox1.Text = ClosedPort
+        form.Link_Hinzufügen.PerformClick()
+        form.ListView1.Items(0).Selected = True
+        Raise(form.ListView1, "OnDoubleClick", EventArgs.Empty)
+        WaitFor(Function() Not form.Label7.Visible, "red lamp off", 13000)
+        WaitFor(Function() form.Label7.Visible, "red lamp on again", 1500)
+        WebRequest.DefaultWebProxy = New WebProxy(Stream.Url)
+        form.Button4.PerformClick()
+        WaitFor(Function() form.Label8.Visible, "green lamp while loading", 2000)
+        WaitFor(Function() form.AxRadioPlayer1.status.StartsWith("Wiedergabe von"), "playing")
+        Pump(700)
+        For i As Integer = 1 To 15
+            Pump(100)
+            Check(form.Label7.Visible, "red lamp stays lit")
+        Next
+    End Sub
+
+End Class
+
+Class VolumeTests
+
+    ' Job 5: + and − step by 5 and stop at 100 and 0; the label follows with its colour bands.
+    Public Shared Sub VolumeButtonsStepAndColour()
+        Dim form = StartForm()
+        For i As Integer = 1 To 11
+            form.Plus.PerformClick()
+        Next
+        Equal(100, form.TrackBar1.Value, "capped at 100")
+        Equal("100%", form.Trackbarmessung.Text, "label")
+        Pump(100)
+        Equal(Color.Lime, form.Trackbarmessung.ForeColor, "colour at 100")
+        Dim bands = {New With {.Value = 75, .Colour = Color.Lime}, New With {.Value = 70, .Colour = Color.Gold},
+                     New With {.Value = 50, .Colour = Color.Gold}, New With {.Value = 45, .Colour = Color.Orange},
+                     New With {.Value = 25, .Colour = Color.Orange}, New With {.Value = 20, .Colour = Color.Red}}
+        For Each band In bands
+            Do While form.TrackBar1.Value > band.Value
+                form.Minus.PerformClick()
+            Loop
+            Pump(100)
+            Equal(band.Colour, form.Trackbarmessung.ForeColor, "colour at " & band.Value)
+        Next
+        For i As Integer = 1 To 5
+            form.Minus.PerformClick()
+        Next
+        Equal(0, form.TrackBar1.Value, "stops at 0")
+        Equal("0%", form.Trackbarmessung.Text, "label at 0")
+        Pump(100)
+        Equal(0, form.AxRadioPlayer1.settings.volume, "player volume")
+    End Sub
+
+End Class
+
+Class WindowTests
+
+    ' Job 4: closing hides the window to the tray; a double-click on the tray icon shows it again.
+    Public Shared Sub CloseHidesToTrayAndDoubleClickShows()
+        Dim form = StartForm()
+        form.Close()
+        Pump(100)
+        Check(Not form.IsDisposed And Not form.Visible, "close cancelled, window hidden")
+        Check(form.System_Tray.Visible, "tray icon shown")
+        Raise(form.System_Tray, "OnDoubleClick", EventArgs.Empty)
+        Pump(100)
+        Check(form.Visible And form.ShowInTaskbar, "shown again")
+    End Sub
 
     ' Job 4: closing hides the window to the tray; Öffnen shows it again with its taskbar entry.
     Public Shared Sub OpenFromTrayShowsWindowInTaskbar()
@@ -49,17 +182,13 @@ Class TrayTests
         Check(form.Visible And form.ShowInTaskbar And Not form.System_Tray.Visible, "shown with a taskbar entry")
     End Sub
 
-End Class
-
-Class SpendeTests
-
-    ' Job 9: Spende plays Test.wav from the working folder and the program goes on running.
-    Public Shared Sub SpendePlaysTestWav()
+    ' Job 9: the size switch toggles between the mini player and the full window.
+    Public Shared Sub SizeSwitchToggles()
         Dim form = StartForm()
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Test.wav"), "Test.wav")
-        form.Spende.PerformClick()
-        Pump(1500)
-        Check(form.Visible, "still running")
+        form.Schalter_Button.PerformClick()
+        Equal(New Size(779, 588), form.Size, "full window")
+        form.Schalter_Button.PerformClick()
+        Equal(New Size(410, 185), form.Size, "mini player")
     End Sub
 
 End Class

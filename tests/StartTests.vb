@@ -44,4 +44,23 @@ Class PlaylistTests
         Equal("http://127.0.0.1/zwei", form.ListView1.Items(1).SubItems(1).Text, "second link")
     End Sub
 
+    ' Job 6: selecting shows the link; double-click and Enter play it; Del removes it from the file.
+    Public Shared Sub SelectPlayAndDeleteLinks()
+        Dim form = StartForm("Eins;;Eins;;http://127.0.0.1/eins;;" & vbCrLf & "Zwei;;Zwei;;http://127.0.0.1/zwei;;" & vbCrLf)
+        form.ListView1.Items(0).Selected = True
+        Pump(50)
+        Equal("http://127.0.0.1/eins", form.TextBox1.Text, "link shown")
+        Raise(form.ListView1, "OnDoubleClick", EventArgs.Empty)
+        Equal("http://127.0.0.1/eins", form.AxRadioPlayer1.URL, "double-click plays")
+        Equal("Pause", form.Play_Stop_Musikplay.Text, "playing")
+        form.ListView1.Items(0).Selected = False
+        form.ListView1.Items(1).Selected = True
+        Raise(form.ListView1, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+        Equal("http://127.0.0.1/zwei", form.AxRadioPlayer1.URL, "Enter plays")
+        Equal("Zwei", form.Auslesen2.Text, "station name")
+        Raise(form.ListView1, "OnKeyUp", New KeyEventArgs(Keys.Delete))
+        Equal(1, form.ListView1.Items.Count, "item deleted")
+        Check(Not IO.File.ReadAllText("WebradioS.cfg").Contains("zwei"), "deleted from WebradioS.cfg")
+    End Sub
+
 End Class
