@@ -2,8 +2,9 @@ Imports System.Net
 
 Class PlayerTests
 
-    ' Job 7: a stream that cannot be opened shows the connection error message.
-    Public Shared Sub UnreachableStreamShowsConnectionError()
+    ' Job 7: a stream that cannot be opened shows the connection error message, and the red lamp
+    ' blinks while no stream information arrives; it stays lit once a station sends it.
+    Public Shared Sub UnreachableStreamShowsErrorAndRedLamp()
         Dim form = StartForm()
         WebRequest.DefaultWebProxy = Nothing
         form.TextBox1.Text = ClosedPort
@@ -13,6 +14,17 @@ Class PlayerTests
         WaitFor(Function() form.ErrorAuslesen.Visible, "error message shown", 12000)
         Pump(300)
         Check(form.ErrorAuslesen.Text.StartsWith("WebradioS kann nicht verbinden!"), "error text: " & form.ErrorAuslesen.Text)
+        WaitFor(Function() Not form.Label7.Visible, "red lamp off", 13000)
+        WaitFor(Function() form.Label7.Visible, "red lamp on again", 1500)
+        WebRequest.DefaultWebProxy = New WebProxy(Stream.Url)
+        form.Button4.PerformClick()
+        WaitFor(Function() form.Label8.Visible, "green lamp while loading", 2000)
+        WaitFor(Function() form.AxRadioPlayer1.status.StartsWith("Wiedergabe von"), "playing")
+        Pump(700)
+        For i As Integer = 1 To 15
+            Pump(100)
+            Check(form.Label7.Visible, "red lamp stays lit")
+        Next
     End Sub
 
     ' Job 7: the status line shows the player's status of the stream that plays.
@@ -32,19 +44,6 @@ Class PlayerTests
         form.PlayStopToolStripMenuItem.PerformClick()
         Equal("Pause", form.Play_Stop_Musikplay.Text, "button after the tray item")
         WaitFor(Function() form.AxRadioPlayer1.status.StartsWith("Wiedergabe von"), "playing again")
-    End Sub
-
-End Class
-
-Class SpendeTests
-
-    ' Job 9: Spende plays Test.wav from the working folder and the program goes on running.
-    Public Shared Sub SpendePlaysTestWav()
-        Dim form = StartForm()
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Test.wav"), "Test.wav")
-        form.Spende.PerformClick()
-        Pump(1500)
-        Check(form.Visible, "still running")
     End Sub
 
 End Class
@@ -99,27 +98,6 @@ Class StationTests
         Equal(form.Top, info.Top, "top")
         form.Button35.PerformClick()
         Check(Not info.Visible, "closed")
-    End Sub
-
-    ' Job 7: the red lamp blinks while no stream information arrives and stays lit once it does.
-    Public Shared Sub RedLampBlinksUntilInformationArrives()
-        Dim form = StartForm()
-        WebRequest.DefaultWebProxy = Nothing
-        form.TextBox1.Text = ClosedPort
-        form.Link_Hinzufügen.PerformClick()
-        form.ListView1.Items(0).Selected = True
-        Raise(form.ListView1, "OnDoubleClick", EventArgs.Empty)
-        WaitFor(Function() Not form.Label7.Visible, "red lamp off", 13000)
-        WaitFor(Function() form.Label7.Visible, "red lamp on again", 1500)
-        WebRequest.DefaultWebProxy = New WebProxy(Stream.Url)
-        form.Button4.PerformClick()
-        WaitFor(Function() form.Label8.Visible, "green lamp while loading", 2000)
-        WaitFor(Function() form.AxRadioPlayer1.status.StartsWith("Wiedergabe von"), "playing")
-        Pump(700)
-        For i As Integer = 1 To 15
-            Pump(100)
-            Check(form.Label7.Visible, "red lamp stays lit")
-        Next
     End Sub
 
 End Class
@@ -189,6 +167,15 @@ Class WindowTests
         Equal(New Size(779, 588), form.Size, "full window")
         form.Schalter_Button.PerformClick()
         Equal(New Size(410, 185), form.Size, "mini player")
+    End Sub
+
+    ' Job 9: Spende plays Test.wav from the working folder and the program goes on running.
+    Public Shared Sub SpendePlaysTestWav()
+        Dim form = StartForm()
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Test.wav"), "Test.wav")
+        form.Spende.PerformClick()
+        Pump(1500)
+        Check(form.Visible, "still running")
     End Sub
 
 End Class

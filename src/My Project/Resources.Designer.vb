@@ -15,7 +15,6 @@ Namespace My.Resources
             End Get
         End Property
 
-
         Friend ReadOnly Property Gelber_Pfeil_Zeigt_Nach_Links() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("Gelber_Pfeil_Zeigt_Nach_Links"), System.Drawing.Bitmap)
