@@ -527,6 +527,10 @@ Partial Public Class WebradioS
         ' Pause
         Pausestatus = Pausestatus
 
+        ' Restores the designer's own order under Mono, which stacks the lamp panel above these buttons.
+        Button35.BringToFront()
+        Hilfe_Menü_Passwortabfrage.BringToFront()
+
     End Sub
 
     Private Sub TextBox1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)

@@ -470,6 +470,7 @@ Partial Public Class WebradioS
             ' this block, including the settings save.
             If e.KeyCode = Keys.Enter And Auslesen2.ForeColor = Color.Gold And ByRenameStartblocker = False Then
 
+                ErrorAuslesen.Visible = False
                 AxRadioPlayer1.URL = RadioLinkReader.Text
                 Auslesen2.Text = ListView1.SelectedItems(0).SubItems(0).Text
                 Auslesen1.ForeColor = Color.Lime
@@ -513,6 +514,7 @@ Partial Public Class WebradioS
     Private Sub ListView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.DoubleClick
         If RadioLinkReader.Text <> "http://" Then
 
+            ErrorAuslesen.Visible = False
             AxRadioPlayer1.URL = RadioLinkReader.Text
             Auslesen2.Text = ListView1.SelectedItems(0).SubItems(0).Text
             Auslesen1.ForeColor = Color.Lime

@@ -3,12 +3,11 @@ Imports System.Net
 Class PlayerTests
 
     ' Job 7: a stream that cannot be opened shows the connection error message, and the red lamp
-    ' blinks while no stream information arrives; it stays lit once a station sends it.
+    ' blinks while no stream information arrives; a working link hides the error, and the lamp
+    ' stays lit once the station sends its information.
     Public Shared Sub UnreachableStreamShowsErrorAndRedLamp()
-        Dim form = StartForm()
+        Dim form = StartForm("Aus;;Aus;;" & ClosedPort & ";;" & vbCrLf & "Test;;Test;;http://radio.example/liste;;" & vbCrLf)
         WebRequest.DefaultWebProxy = Nothing
-        form.TextBox1.Text = ClosedPort
-        form.Link_Hinzufügen.PerformClick()
         form.ListView1.Items(0).Selected = True
         Raise(form.ListView1, "OnDoubleClick", EventArgs.Empty)
         WaitFor(Function() form.ErrorAuslesen.Visible, "error message shown", 12000)
@@ -17,7 +16,10 @@ Class PlayerTests
         WaitFor(Function() Not form.Label7.Visible, "red lamp off", 13000)
         WaitFor(Function() form.Label7.Visible, "red lamp on again", 1500)
         WebRequest.DefaultWebProxy = New WebProxy(Stream.Url)
-        form.Button4.PerformClick()
+        form.ListView1.Items(0).Selected = False
+        form.ListView1.Items(1).Selected = True
+        Raise(form.ListView1, "OnDoubleClick", EventArgs.Empty)
+        Check(Not form.ErrorAuslesen.Visible, "error hidden")
         WaitFor(Function() form.Label8.Visible, "green lamp while loading", 2000)
         WaitFor(Function() form.AxRadioPlayer1.status.StartsWith("Wiedergabe von"), "playing")
         Pump(700)

@@ -61,6 +61,27 @@ Class PlaylistTests
         Raise(form.ListView1, "OnKeyUp", New KeyEventArgs(Keys.Delete))
         Equal(1, form.ListView1.Items.Count, "item deleted")
         Check(Not IO.File.ReadAllText("WebradioS.cfg").Contains("zwei"), "deleted from WebradioS.cfg")
+        form.ListView1.Items(0).Selected = True
+        Raise(form.ListView1, "OnKeyUp", New KeyEventArgs(Keys.Delete))
+        CloseForms()
+        form = Global.WebradioS.My.MyProject.Forms.WebradioS
+        form.Show()
+        Pump(200)
+        Equal(0, form.ListView1.Items.Count, "emptied playlist read back")
+        Equal("WebradioS", form.Text, "title")
+        Equal(New Size(410, 185), form.Size, "window size")
+    End Sub
+
+    ' Job 6: a link dragged onto the playlist is taken as a link, added as name and link, and saved.
+    Public Shared Sub DraggedLinkIsAddedAndSaved()
+        Dim form = StartForm()
+        Dim drag As New DragEventArgs(New DataObject(DataFormats.Text, "http://127.0.0.1/drei"), 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
+        Raise(form.ListView1, "OnDragEnter", drag)
+        Equal(DragDropEffects.Link, drag.Effect, "drag effect")
+        Raise(form.ListView1, "OnDragDrop", drag)
+        Equal("http://127.0.0.1/drei", form.ListView1.Items(0).Text, "name")
+        Equal("http://127.0.0.1/drei", form.ListView1.Items(0).SubItems(1).Text, "link")
+        Check(IO.File.ReadAllText("WebradioS.cfg").Contains("http://127.0.0.1/drei"), "saved in WebradioS.cfg")
     End Sub
 
 End Class
