@@ -50,6 +50,12 @@ Module Runner
             .Save4 = ""
             .Save()
         End With
+        Return StartAgain()
+    End Function
+
+    ' Starts the main form again in the same working folder, as the program's next start does.
+    Function StartAgain() As MainForm
+        CloseForms()
         Dim form As MainForm = Global.WebradioS.My.MyProject.Forms.WebradioS
         form.Show()
         Pump(300)

@@ -34,10 +34,7 @@ Class PlaylistTests
         form.Link_Hinzufügen.PerformClick()
         form.TextBox1.Text = "http://127.0.0.1/zwei"
         Raise(form.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Return))
-        CloseForms()
-        form = Global.WebradioS.My.MyProject.Forms.WebradioS
-        form.Show()
-        Pump(200)
+        form = StartAgain()
         Equal(2, form.ListView1.Items.Count, "items read back")
         Equal("http://127.0.0.1/eins", form.ListView1.Items(0).Text, "first name")
         Equal("http://127.0.0.1/eins", form.ListView1.Items(0).SubItems(1).Text, "first link")
@@ -63,10 +60,7 @@ Class PlaylistTests
         Check(Not IO.File.ReadAllText("WebradioS.cfg").Contains("zwei"), "deleted from WebradioS.cfg")
         form.ListView1.Items(0).Selected = True
         Raise(form.ListView1, "OnKeyUp", New KeyEventArgs(Keys.Delete))
-        CloseForms()
-        form = Global.WebradioS.My.MyProject.Forms.WebradioS
-        form.Show()
-        Pump(200)
+        form = StartAgain()
         Equal(0, form.ListView1.Items.Count, "emptied playlist read back")
         Equal("WebradioS", form.Text, "title")
         Equal(New Size(410, 185), form.Size, "window size")
