@@ -337,8 +337,9 @@ Partial Public Class WebradioS
         ' therefore never ends the program; only SchließenToolStripMenuItem does that.
         If e.Cancel = False Then
             e.Cancel = True
-            Me.Hide()
+            ' ShowInTaskbar before Hide: Mono maps the window it re-creates for ShowInTaskbar again.
             Me.ShowInTaskbar = False
+            Me.Hide()
             System_Tray.Visible = True
             ' The 2000 is the balloon's timeout in milliseconds.
             System_Tray.ShowBalloonTip(2000, "System Tray", "WebradioS wurde in System Tray gesetzt!", System.Windows.Forms.ToolTipIcon.Info)
@@ -357,6 +358,8 @@ Partial Public Class WebradioS
     Private Sub System_Tray_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles System_Tray.DoubleClick
         Me.Show()
         Me.ShowInTaskbar = True
+        ' Makes Mono stack the re-created child windows in the designer's order again.
+        Me.OnVisibleChanged(EventArgs.Empty)
         Me.System_Tray.Visible = False
     End Sub
 
@@ -366,6 +369,8 @@ Partial Public Class WebradioS
     Private Sub ÖffnenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖffnenToolStripMenuItem.Click
         Me.Show()
         Me.ShowInTaskbar = True
+        ' Makes Mono stack the re-created child windows in the designer's order again.
+        Me.OnVisibleChanged(EventArgs.Empty)
         Me.System_Tray.Visible = False
     End Sub
 
@@ -460,6 +465,10 @@ Partial Public Class WebradioS
     ' Einstellung WebradioS_Load
 
     Private Sub WebradioS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono raises Load again for each window it re-creates when ShowInTaskbar changes.
+        Static loaded As Boolean
+        If loaded Then Return
+        loaded = True
 
         ' Verbergen von Menu unterpunkte
         TechnoBaseToolStripMenuItem.Visible = False

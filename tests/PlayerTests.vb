@@ -139,9 +139,11 @@ End Class
 
 Class WindowTests
 
-    ' Job 4: closing hides the window to the tray; a double-click on the tray icon shows it again.
+    ' Job 4: closing hides the window to the tray; a double-click on the tray icon shows it again,
+    ' with the station still playing and the playlist unchanged.
     Public Shared Sub CloseHidesToTrayAndDoubleClickShows()
-        Dim form = StartForm()
+        Dim form = StartForm("Eins;;Eins;;http://127.0.0.1/eins;;" & vbCrLf & "Zwei;;Zwei;;http://127.0.0.1/zwei;;" & vbCrLf)
+        form.Button4.PerformClick()
         form.Close()
         Pump(100)
         Check(Not form.IsDisposed And Not form.Visible, "close cancelled, window hidden")
@@ -149,6 +151,8 @@ Class WindowTests
         Raise(form.System_Tray, "OnDoubleClick", EventArgs.Empty)
         Pump(100)
         Check(form.Visible And form.ShowInTaskbar, "shown again")
+        Equal(2, form.ListView1.Items.Count, "playlist unchanged")
+        Equal("Pause", form.Play_Stop_Musikplay.Text, "station still plays")
     End Sub
 
     ' Job 4: closing hides the window to the tray; Öffnen shows it again with its taskbar entry.
