@@ -268,10 +268,8 @@ Partial Public Class WebradioS
                 Play_Stop_Musikplay.Text = "Play"
                 PlayStopToolStripMenuItem.Text = "Play"
                 ' This capitalises the first letter of the media name, so "station" becomes
-                ' "Station". An empty name makes Chars(0) throw, and the Catch below swallows it.
-                ' The button then already reads "Play", but the label stays Lime and the stream is
-                ' not stopped.
-                Label6.Text = AxRadioPlayer1.currentMedia.name.Chars(0).ToString.ToUpper & AxRadioPlayer1.currentMedia.name.Substring(1)
+                ' "Station"; Mid leaves an empty name, as a stream has while it loads, empty.
+                Label6.Text = UCase(Mid(AxRadioPlayer1.currentMedia.name, 1, 1)) & Mid(AxRadioPlayer1.currentMedia.name, 2)
                 ErrorAuslesen.Visible = False
                 Auslesen1.ForeColor = Color.Yellow
                 Auslesen1.Text = "Das Webradio empfängt in moment keine Daten von Radiosender."
@@ -333,8 +331,10 @@ Partial Public Class WebradioS
     ' WebradioS in System Tray legen
 
     Private Sub WebradioS_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing the window is cancelled and the form goes to the tray instead. The close box
-        ' therefore never ends the program; only SchließenToolStripMenuItem does that.
+        ' Closing the window is cancelled and the form goes to the tray instead, except when Windows
+        ' shuts down or logs off. The close box therefore never ends the program; only
+        ' SchließenToolStripMenuItem does that.
+        If e.CloseReason = CloseReason.WindowsShutDown Then Return
         If e.Cancel = False Then
             e.Cancel = True
             ' ShowInTaskbar before Hide: Mono maps the window it re-creates for ShowInTaskbar again.
@@ -390,10 +390,6 @@ Partial Public Class WebradioS
     ' Extra Panel tasten
 
     Private Sub Plus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Plus.Click
-        ' The player gets the value from before the step, so it lags one click behind the bar. At
-        ' 50, the player is set to 50 and the bar moves to 55.
-        AxRadioPlayer1.settings.volume = TrackBar1.Value
-
         ' These steps cap the bar at 100: 96 gains 4, 99 gains 1, and at 100 nothing changes.
         If TrackBar1.Value <= 95 Then
             TrackBar1.Value += 5
@@ -407,13 +403,12 @@ Partial Public Class WebradioS
             TrackBar1.Value += 1
         End If
 
+        ' The player gets the value after the step, the one the bar and the label show.
+        AxRadioPlayer1.settings.volume = TrackBar1.Value
         Trackbarmessung.Text = CStr(TrackBar1.Value) & "%"
     End Sub
 
     Private Sub Minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Minus.Click
-
-        ' As with Plus, the player takes the old value. At 50 it gets 50 and the bar drops to 45.
-        AxRadioPlayer1.settings.volume = TrackBar1.Value
 
         ' These steps stop at 0: 3 drops by 3, and 0 stays 0.
         If TrackBar1.Value >= 5 Then
@@ -428,6 +423,8 @@ Partial Public Class WebradioS
             TrackBar1.Value -= 1
         End If
 
+        ' As with Plus, the player takes the new value.
+        AxRadioPlayer1.settings.volume = TrackBar1.Value
         Trackbarmessung.Text = CStr(TrackBar1.Value) & "%"
 
     End Sub
@@ -590,14 +587,14 @@ Partial Public Class WebradioS
 
 
     ''' <summary>
-    ''' This waits pau seconds while Application.DoEvents keeps the form handling input. Timer
-    ''' counts seconds since midnight as a Single, so Pause(1.5) loops until it has advanced by 1.5.
+    ''' This waits pau seconds while Application.DoEvents keeps the form handling input. The
+    ''' Stopwatch runs on across midnight, and the short sleep keeps the loop from taking a whole core.
     ''' </summary>
     Public Sub Pause(ByVal pau As Single)
-        Dim start As Single = Microsoft.VisualBasic.DateAndTime.Timer
-        Dim fin As Single = start + pau
-        Do While Microsoft.VisualBasic.DateAndTime.Timer < fin
+        Dim start As Stopwatch = Stopwatch.StartNew()
+        Do While start.Elapsed.TotalSeconds < pau
             Application.DoEvents()
+            Threading.Thread.Sleep(10)
         Loop
     End Sub
 

@@ -226,11 +226,12 @@ Partial Public Class WebradioS
         Label9.Text = Radiostatus
 
         ' TimeSpan.ToString adds fractional seconds when they are not zero. For example, 65.5 s
-        ' gives "00:01:05.5000000", which the split below cuts to "00:01:05".
+        ' gives "00:01:05.5000000", which the line below cuts to "00:01:05". The dot after a day
+        ' count, as in "1.00:01:05", stands before the first colon and stays.
         Label10.Text = TimeSpan.FromSeconds(AxRadioPlayer1.Ctlcontrols.currentPosition).ToString
 
-        If InStr(Label10.Text, ".") Then
-            Label10.Text = Label10.Text.Split("."c)(0)
+        If InStrRev(Label10.Text, ".") > InStr(Label10.Text, ":") Then
+            Label10.Text = Label10.Text.Remove(InStrRev(Label10.Text, ".") - 1)
         End If
 
         ' The Pause key toggles playback and stores the current status texts at once.
@@ -371,20 +372,24 @@ Partial Public Class WebradioS
         ' File number 1 is fixed, so nothing else may hold file number 1 open while the list
         ' loads.
         FileOpen(1, Path, OpenMode.Input, OpenAccess.Default)
-        With LstVw.Items
-            Do Until EOF(1)
-                Str = LineInput(1)
-                Arr = Split(Str, ";;")
-                ' Arr(0) becomes the item key and Arr(1) the item text, both the name. From field
-                ' 2 onward the fields become subitems, up to the column count, so with two columns
-                ' Arr(2), the link, is subitem 1.
-                LstItm = .Add(Arr(0), Arr(1))
-                For N = 2 To i
-                    LstItm.SubItems.Add(Arr(N))
-                Next N
-            Loop
-        End With
-        FileClose(1)
+        ' Finally closes file number 1 also when a short line makes the split below fail.
+        Try
+            With LstVw.Items
+                Do Until EOF(1)
+                    Str = LineInput(1)
+                    Arr = Split(Str, ";;")
+                    ' Arr(0) becomes the item key and Arr(1) the item text, both the name. From field
+                    ' 2 onward the fields become subitems, up to the column count, so with two columns
+                    ' Arr(2), the link, is subitem 1.
+                    LstItm = .Add(Arr(0), Arr(1))
+                    For N = 2 To i
+                        LstItm.SubItems.Add(Arr(N))
+                    Next N
+                Loop
+            End With
+        Finally
+            FileClose(1)
+        End Try
         Return LstVw
     End Function
 
@@ -571,7 +576,7 @@ Partial Public Class WebradioS
         'name hier falls keine weiteren angaben vorhanden als Ersatz der fehlenden infos namen
 
         If InStr(AxRadioPlayer1.status, "Wiedergabe von") Then
-            Radioinformation = ("Artist: " & AxRadioPlayer1.currentMedia.getItemInfo("Artist") & vbCrLf & "Title: " & AxRadioPlayer1.currentMedia.getItemInfo("Title") & vbCrLf & "Genre: " & AxRadioPlayer1.currentMedia.getItemInfo("WM/Genre") & vbCrLf & "Name: " & AxRadioPlayer1.currentMedia.getItemInfo("Name") & vbCrLf & "Author: " & AxRadioPlayer1.currentMedia.getItemInfo("author") & vbCrLf & "Album: " & AxRadioPlayer1.currentMedia.getItemInfo("Album") & vbCrLf & "Copyright: " & AxRadioPlayer1.currentMedia.getItemInfo("copyright") & vbCrLf & "Artist: " & AxRadioPlayer1.currentMedia.getItemInfo("Abstract") & vbCrLf & "Bitrate: " & AxRadioPlayer1.currentMedia.getItemInfo("Bitrate") / 1000 & " " & "kbps" & vbCrLf & "Duration: " & AxRadioPlayer1.currentMedia.getItemInfo("duration").ToString)
+            Radioinformation = ("Artist: " & AxRadioPlayer1.currentMedia.getItemInfo("Artist") & vbCrLf & "Title: " & AxRadioPlayer1.currentMedia.getItemInfo("Title") & vbCrLf & "Genre: " & AxRadioPlayer1.currentMedia.getItemInfo("WM/Genre") & vbCrLf & "Name: " & AxRadioPlayer1.currentMedia.getItemInfo("Name") & vbCrLf & "Author: " & AxRadioPlayer1.currentMedia.getItemInfo("author") & vbCrLf & "Album: " & AxRadioPlayer1.currentMedia.getItemInfo("Album") & vbCrLf & "Copyright: " & AxRadioPlayer1.currentMedia.getItemInfo("copyright") & vbCrLf & "Abstract: " & AxRadioPlayer1.currentMedia.getItemInfo("Abstract") & vbCrLf & "Bitrate: " & Val(AxRadioPlayer1.currentMedia.getItemInfo("Bitrate")) / 1000 & " " & "kbps" & vbCrLf & "Duration: " & AxRadioPlayer1.currentMedia.getItemInfo("duration").ToString)
         Else
             Radioinformation = "" 'leerstellen weil überflüssig
         End If
@@ -630,7 +635,7 @@ Partial Public Class WebradioS
             ' Label6 holds the media name with its first letter upper-cased, for example "radio
             ' eins" becomes "Radio eins". It is rewritten only when that name changes, when the
             ' play button text differs from PlayStop, or while Label9 mentions "Pufferung".
-            If Label6.Text <> AxRadioPlayer1.currentMedia.name(0).ToString.ToUpper() & AxRadioPlayer1.currentMedia.name.Substring(1) Or PlayStop <> Play_Stop_Musikplay.Text Or InStr(Label9.Text, "Pufferung") Then
+            If Label6.Text <> UCase(Mid(AxRadioPlayer1.currentMedia.name, 1, 1)) & Mid(AxRadioPlayer1.currentMedia.name, 2) Or PlayStop <> Play_Stop_Musikplay.Text Or InStr(Label9.Text, "Pufferung") Then
 
                 'Problem "Pufferung für Radiosender ": siehe Funktion
                 'Beim Laden eines Senders ist erst der Radiositenname verfügbar, dieser wird erst nach dem Laden des Bufferings angezeigt
@@ -639,7 +644,7 @@ Partial Public Class WebradioS
                 'Oder ob die Playliste gestoppt wurde: Wir starten einen neuen Sender mit gleichem Namen
                 'Oder wenn wir Pufferung einstellen: zurückstellen für zu buffernde Sender
                 Label8.Visible = True
-                Label6.Text = AxRadioPlayer1.currentMedia.name(0).ToString.ToUpper() & AxRadioPlayer1.currentMedia.name.Substring(1)
+                Label6.Text = UCase(Mid(AxRadioPlayer1.currentMedia.name, 1, 1)) & Mid(AxRadioPlayer1.currentMedia.name, 2)
                 PlayStop = Play_Stop_Musikplay.Text
             Else
                 Label8.Visible = False

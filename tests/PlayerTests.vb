@@ -4,7 +4,8 @@ Class PlayerTests
 
     ' Job 7: a stream that cannot be opened shows the connection error message, and the red lamp
     ' blinks while no stream information arrives; a working link hides the error, and the lamp
-    ' stays lit once the station sends its information.
+    ' stays lit once the station sends its information. The closed port's address names no file,
+    ' so the lamp timer meets an empty media name.
     Public Shared Sub UnreachableStreamShowsErrorAndRedLamp()
         Dim form = StartForm("Aus;;Aus;;" & ClosedPort & ";;" & vbCrLf & "Test;;Test;;http://radio.example/liste;;" & vbCrLf)
         WebRequest.DefaultWebProxy = Nothing
@@ -36,7 +37,8 @@ Class PlayerTests
         WaitFor(Function() form.Label9.Text.Contains("Wiedergabe von Teststation"), "status line: " & form.Label9.Text)
     End Sub
 
-    ' Job 3 and 4: after the Play/Pause button stopped a station, the tray menu's item resumes it.
+    ' Job 3 and 4: after the Play/Pause button stopped a station while it loads, with no media name
+    ' yet, the tray menu's item resumes it.
     Public Shared Sub TrayItemResumesAfterButton()
         Dim form = StartForm()
         form.Button4.PerformClick()
@@ -87,9 +89,10 @@ Class StationTests
         Check(form.ErrorAuslesen.Visible And form.ErrorAuslesen.Text = "Radiosender bitte auswählen!", "prompt: " & form.ErrorAuslesen.Text)
     End Sub
 
-    ' Job 8: Info shows the stream's title and bitrate beside the main window; a second click closes it.
+    ' Job 8: Info shows the stream's title and bitrate beside the main window, also for a stream that
+    ' sends no bitrate; a second click closes it.
     Public Shared Sub InfoWindowShowsStreamBeside()
-        Dim form = StartForm()
+        Dim form = StartForm("Ohne;;Ohne;;http://radio.example/ohne-bitrate;;" & vbCrLf)
         form.Button4.PerformClick()
         WaitFor(Function() form.AxRadioPlayer1.status.StartsWith("Wiedergabe von"), "playing")
         form.Button35.PerformClick()
@@ -98,6 +101,10 @@ Class StationTests
         Check(info.Senderinformation.Text.Contains("Bitrate: 128 kbps"), "bitrate: " & info.Senderinformation.Text)
         Equal(form.Left - 412, info.Left, "left")
         Equal(form.Top, info.Top, "top")
+        form.ListView1.Items(0).Selected = True
+        Raise(form.ListView1, "OnDoubleClick", EventArgs.Empty)
+        WaitFor(Function() info.Senderinformation.Text.Contains("Bitrate: 0 kbps"), "no bitrate: " & info.Senderinformation.Text)
+        Check(info.Senderinformation.Text.Contains("Abstract: "), "abstract line: " & info.Senderinformation.Text)
         form.Button35.PerformClick()
         Check(Not info.Visible, "closed")
     End Sub

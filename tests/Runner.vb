@@ -109,7 +109,8 @@ Module Runner
 End Module
 
 ' A local web-radio stream: answers every request, also as the proxy for any station address, with
-' icy headers, one block of audio bytes and a metadata block, then closes.
+' icy headers (no bitrate for an address holding "ohne-bitrate"), one block of audio bytes and a
+' metadata block, then closes.
 Class LocalStream
     Public ReadOnly Url As String
     Public Requests As Integer
@@ -135,6 +136,7 @@ Class LocalStream
     Private Sub Serve(ByVal connection As TcpClient)
         Using client As TcpClient = connection, net As NetworkStream = client.GetStream()
             Dim reader As New StreamReader(net, Encoding.ASCII)
+            Dim request As String = reader.ReadLine()
             Do While reader.ReadLine() <> ""
             Loop
             Interlocked.Increment(Requests)
@@ -142,7 +144,7 @@ Class LocalStream
             metadata = metadata.PadRight(CInt(Math.Ceiling(metadata.Length / 16)) * 16, ChrW(0))
             Dim answer As New MemoryStream()
             Dim head() As Byte = Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Type: audio/mpeg" & vbCrLf &
-                "icy-name: Teststation" & vbCrLf & "icy-genre: Testgenre" & vbCrLf & "icy-br: 128" & vbCrLf & "icy-metaint: 16" & vbCrLf & vbCrLf)
+                "icy-name: Teststation" & vbCrLf & "icy-genre: Testgenre" & vbCrLf & If(request.Contains("ohne-bitrate"), "", "icy-br: 128" & vbCrLf) & "icy-metaint: 16" & vbCrLf & vbCrLf)
             answer.Write(head, 0, head.Length)
             answer.Write(New Byte(15) {}, 0, 16)
             answer.WriteByte(CByte(metadata.Length \ 16))

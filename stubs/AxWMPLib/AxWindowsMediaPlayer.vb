@@ -2,7 +2,8 @@
 ' be had here. Setting URL opens the stream for real with WebRequest (so the standard proxy setting
 ' applies), reads its headers and first metadata block off the UI thread, then closes it. It keeps the
 ' play state, position and volume, and raises MediaError when the stream cannot be opened. It decodes
-' and plays no audio.
+' and plays no audio. The media name is the address's file name until the stream sends its own, so an
+' address without one has an empty name while it loads; a stream that sends no bitrate has none.
 Imports System.ComponentModel
 Imports System.IO
 Imports System.Net
@@ -169,7 +170,7 @@ Namespace AxWMPLib
                     info("Name") = response.Headers("icy-name")
                     info("WM/Genre") = response.Headers("icy-genre")
                     info("Abstract") = response.Headers("icy-description")
-                    info("Bitrate") = CStr(Val(response.Headers("icy-br")) * 1000)
+                    If response.Headers("icy-br") <> "" Then info("Bitrate") = CStr(Val(response.Headers("icy-br")) * 1000)
                     Dim metaint As Integer = CInt(Val(response.Headers("icy-metaint")))
                     If metaint > 0 AndAlso ReadBytes(body, metaint).Length = metaint Then
                         Dim length() As Byte = ReadBytes(body, 1)
@@ -242,7 +243,6 @@ Namespace AxWMPLib
                 Try
                     Dim uri As New Uri(address)
                     fallbackName = Path.GetFileNameWithoutExtension(uri.AbsolutePath)
-                    If fallbackName = "" Then fallbackName = uri.Host
                 Catch ex As UriFormatException
                 End Try
             End Sub
@@ -261,7 +261,7 @@ Namespace AxWMPLib
             Public Function getItemInfo(ByVal bstrItemName As String) As String Implements WMPLib.IWMPMedia.getItemInfo
                 Dim value As String = Nothing
                 If info.TryGetValue(bstrItemName, value) AndAlso value IsNot Nothing Then Return value
-                If bstrItemName = "Bitrate" Or bstrItemName = "duration" Then Return "0"
+                If bstrItemName = "duration" Then Return "0"
                 Return ""
             End Function
         End Class
