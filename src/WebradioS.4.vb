@@ -1,4 +1,0 @@
-Partial Public Class WebradioS
-    Inherits System.Windows.Forms.Form
-
-End Class
