@@ -431,7 +431,7 @@ Partial Public Class WebradioS
 
     ' Listview
 
-    Private Sub Favoritlistbutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link_Hinzufügen.Click
+    Private Sub Link_Hinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link_Hinzufügen.Click
         If InStr(TextBox1.Text, "http://") Then
 
             Dim ITEM As ListViewItem

@@ -8,7 +8,7 @@ Partial Public Class WebradioS
     Public WithEvents AxRadioPlayer1 As AxWMPLib.AxWindowsMediaPlayer
     Public WithEvents Radiosender As System.Windows.Forms.ColumnHeader
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Try
             ' The colour of Auslesen1 doubles as the player state. Only lime, yellow or red allow
@@ -50,7 +50,7 @@ Partial Public Class WebradioS
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' This is the same colour check as in Button1_Click_1, but without a Try. An exception
+        ' This is the same colour check as in Button1_Click, but without a Try. An exception
         ' here skips the settings save below.
         If (Auslesen1.ForeColor = Color.Lime) Or _
                 (Auslesen1.ForeColor = Color.Yellow) Or _

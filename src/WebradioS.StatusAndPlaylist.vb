@@ -48,7 +48,7 @@ Partial Public Class WebradioS
         End Try
     End Sub
 
-    Private Sub AxWindowsMediaPlayer1_MediaError(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles AxRadioPlayer1.MediaError
+    Private Sub AxRadioPlayer1_MediaError(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles AxRadioPlayer1.MediaError
         ' The message is set only while the label is hidden, so repeated errors do not reset its
         ' blink colour.
         If ErrorAuslesen.Visible = False Then
@@ -58,7 +58,7 @@ Partial Public Class WebradioS
         End If
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Fehler_Auslesen.Tick
+    Private Sub Timer_Fehler_Auslesen_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Fehler_Auslesen.Tick
         ' ErrorAuslesen blinks red/black only while it is visible. Ende blinks black/cyan on every
         ' tick. Any other colour stops the toggling.
         If ErrorAuslesen.ForeColor = Color.Red And ErrorAuslesen.Visible = True Then
@@ -85,7 +85,7 @@ Partial Public Class WebradioS
     End Function
 
 
-    Private Sub AxWindowsMediaPlayer1_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AxRadioPlayer1_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
         AxRadioPlayer1.URL = TestInetConnection()
     End Sub
 
@@ -147,7 +147,7 @@ Partial Public Class WebradioS
     End Sub
 
     'Volumenkontrolle
-    Private Sub LautstärkeTimer_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LautstärkeTimer.Tick
+    Private Sub LautstärkeTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LautstärkeTimer.Tick
         ' Stepping only below Maximum, or above Minimum, keeps TrackBar.Value inside its range,
         ' where setting it cannot throw.
         If Not TrackBar1.Value = TrackBar1.Maximum Then ' Maximaler Wert setzen
@@ -211,8 +211,8 @@ Partial Public Class WebradioS
                 Encoding = System.Text.Encoding.Default
             End If
 
-            Using __WriteToFile As New StreamWriter(Text_File, Append_Text, Encoding)
-                __WriteToFile.WriteLine(Text)
+            Using Writer As New StreamWriter(Text_File, Append_Text, Encoding)
+                Writer.WriteLine(Text)
             End Using
             Write_Text_To_File = True
         Catch e As Exception
@@ -220,7 +220,7 @@ Partial Public Class WebradioS
         End Try
     End Function
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayStopRadioTimer.Tick
+    Private Sub PlayStopRadioTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayStopRadioTimer.Tick
 
         Radiostatus = vbCrLf & AxRadioPlayer1.status & vbCrLf
         Label9.Text = Radiostatus
@@ -283,22 +283,22 @@ Partial Public Class WebradioS
 
     Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         'Recordersound
-        Dim Mp3test As String
+        Dim Befehl As String
         ' A zero-length buffer with length 0 means MCI returns no reply text.
         rs = New String(" "c, 0)
 
-        Mp3test = "Open New Type waveaudio Alias capture"
-        mciSendString(Mp3test, rs, 0, cb)
-        Mp3test = "record capture"
-        mciSendString(Mp3test, rs, 0, cb)
+        Befehl = "Open New Type waveaudio Alias capture"
+        mciSendString(Befehl, rs, 0, cb)
+        Befehl = "record capture"
+        mciSendString(Befehl, rs, 0, cb)
 
         'Einfacherrecorder
-        Mp3test = "open new Type waveaudio Alias recsound"
+        Befehl = "open new Type waveaudio Alias recsound"
         Dim einfacheraufname As String = ""
-        mciSendString(Mp3test, einfacheraufname, 0, 0)
-        Mp3test = "record recsound"
+        mciSendString(Befehl, einfacheraufname, 0, 0)
+        Befehl = "record recsound"
         Dim einfacherauf As String = ""
-        mciSendString(Mp3test, einfacherauf, 0, 0)
+        mciSendString(Befehl, einfacherauf, 0, 0)
 
         ' Start and stop buttons are toggled so that each alias is opened once before it is
         ' stopped.
@@ -309,32 +309,32 @@ Partial Public Class WebradioS
 
     Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         'Recordersound
-        Dim Mp3test As String
+        Dim Befehl As String
         ' The order is stop, save, close. Closing an MCI "new" device drops any recording that has
         ' not been saved.
-        Mp3test = "Stop capture" 'And record anhalten
-        mciSendString(Mp3test, rs, 0, cb)
+        Befehl = "Stop capture" 'And record anhalten
+        mciSendString(Befehl, rs, 0, cb)
 
         ' The capture alias is saved to Path, which is the same file Spende plays. The recsound
         ' alias is saved as aufnahme.wav in the current directory.
-        Mp3test = "save capture " & Path
-        mciSendString(Mp3test, rs, 0, cb)
+        Befehl = "save capture " & Path
+        mciSendString(Befehl, rs, 0, cb)
 
         'Dateiname zb.: "capture.mp3" "capture.wav" je nach bedarf
-        Mp3test = "Close capture"
-        mciSendString(Mp3test, rs, 0, cb)
+        Befehl = "Close capture"
+        mciSendString(Befehl, rs, 0, cb)
 
         Button1.Enabled = True
         Button2.Enabled = False
         Button3.Enabled = True
 
         'Einfacheraufnamespeichern
-        Mp3test = "save recsound aufnahme.wav"
+        Befehl = "save recsound aufnahme.wav"
         Dim einfacher As String = ""
-        mciSendString(Mp3test, einfacher, 0, 0)
-        Mp3test = "close recsound"
+        mciSendString(Befehl, einfacher, 0, 0)
+        Befehl = "close recsound"
         Dim einfacherclose As String = ""
-        mciSendString(Mp3test, einfacherclose, 0, 0)
+        mciSendString(Befehl, einfacherclose, 0, 0)
 
         ' This stops sound started with My.Computer.Audio.Play, such as the Spende playback.
         My.Computer.Audio.Stop()
@@ -394,15 +394,15 @@ Partial Public Class WebradioS
     End Function
 
     Private Sub ListView1_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListView1.DragDrop
-        Dim LstView As ListViewItem
-        Dim ListDate As String
+        Dim LstItm As ListViewItem
+        Dim Link As String
 
         ' The dropped text serves as both the item name and the link in subitem 1. Ctrl+F1 can
         ' rename it later.
-        ListDate = e.Data.GetData(DataFormats.Text)
-        LstView = ListView1.Items.Add(ListDate)
-        LstView.SubItems.Add(ListDate)
-        LstView = Nothing
+        Link = e.Data.GetData(DataFormats.Text)
+        LstItm = ListView1.Items.Add(Link)
+        LstItm.SubItems.Add(Link)
+        LstItm = Nothing
 
         ListView1.Sorting = Windows.Forms.SortOrder.Ascending
 
@@ -554,10 +554,10 @@ Partial Public Class WebradioS
     End Sub
 
     Private Sub Alle_Links_Löschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Alle_Links_Löschen.Click
-        Dim Antwort3 As Integer
-        Antwort3 = MsgBox("Achtung, du bist gerade dabei die sämtliche Liste zu leeren. Willst du das wirklich tun? Einmal ausgeführt ist dies nicht wiederherstellbar.", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation)
+        Dim Antwort As Integer
+        Antwort = MsgBox("Achtung, du bist gerade dabei die sämtliche Liste zu leeren. Willst du das wirklich tun? Einmal ausgeführt ist dies nicht wiederherstellbar.", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation)
 
-        Select Case Antwort3
+        Select Case Antwort
             Case MsgBoxResult.Ok
                 ListView1.Items.Clear()
                 ListViewSave(ListView1, "WebradioS.cfg")
