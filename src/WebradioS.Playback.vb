@@ -405,7 +405,7 @@ Partial Public Class WebradioS
 
         ' The player gets the value after the step, the one the bar and the label show.
         AxRadioPlayer1.settings.volume = TrackBar1.Value
-        Trackbarmessung.Text = CStr(TrackBar1.Value) & "%"
+        Trackbarmessung.Text = TrackBar1.Value & "%"
     End Sub
 
     Private Sub Minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Minus.Click
@@ -425,7 +425,7 @@ Partial Public Class WebradioS
 
         ' As with Plus, the player takes the new value.
         AxRadioPlayer1.settings.volume = TrackBar1.Value
-        Trackbarmessung.Text = CStr(TrackBar1.Value) & "%"
+        Trackbarmessung.Text = TrackBar1.Value & "%"
 
     End Sub
 
@@ -529,9 +529,6 @@ Partial Public Class WebradioS
         Me.Width = 410
         Me.Height = 185
         Me.Text = "WebradioS"
-
-        ' Pause
-        Pausestatus = Pausestatus
 
         ' Restores the designer's own order under Mono, which stacks the lamp panel above these buttons.
         Button35.BringToFront()

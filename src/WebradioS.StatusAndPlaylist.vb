@@ -294,11 +294,9 @@ Partial Public Class WebradioS
 
         'Einfacherrecorder
         Befehl = "open new Type waveaudio Alias recsound"
-        Dim einfacheraufname As String = ""
-        mciSendString(Befehl, einfacheraufname, 0, 0)
+        mciSendString(Befehl, "", 0, 0)
         Befehl = "record recsound"
-        Dim einfacherauf As String = ""
-        mciSendString(Befehl, einfacherauf, 0, 0)
+        mciSendString(Befehl, "", 0, 0)
 
         ' Start and stop buttons are toggled so that each alias is opened once before it is
         ' stopped.
@@ -330,11 +328,9 @@ Partial Public Class WebradioS
 
         'Einfacheraufnamespeichern
         Befehl = "save recsound aufnahme.wav"
-        Dim einfacher As String = ""
-        mciSendString(Befehl, einfacher, 0, 0)
+        mciSendString(Befehl, "", 0, 0)
         Befehl = "close recsound"
-        Dim einfacherclose As String = ""
-        mciSendString(Befehl, einfacherclose, 0, 0)
+        mciSendString(Befehl, "", 0, 0)
 
         ' This stops sound started with My.Computer.Audio.Play, such as the Spende playback.
         My.Computer.Audio.Stop()
@@ -576,7 +572,7 @@ Partial Public Class WebradioS
         'name hier falls keine weiteren angaben vorhanden als Ersatz der fehlenden infos namen
 
         If InStr(AxRadioPlayer1.status, "Wiedergabe von") Then
-            Radioinformation = ("Artist: " & AxRadioPlayer1.currentMedia.getItemInfo("Artist") & vbCrLf & "Title: " & AxRadioPlayer1.currentMedia.getItemInfo("Title") & vbCrLf & "Genre: " & AxRadioPlayer1.currentMedia.getItemInfo("WM/Genre") & vbCrLf & "Name: " & AxRadioPlayer1.currentMedia.getItemInfo("Name") & vbCrLf & "Author: " & AxRadioPlayer1.currentMedia.getItemInfo("author") & vbCrLf & "Album: " & AxRadioPlayer1.currentMedia.getItemInfo("Album") & vbCrLf & "Copyright: " & AxRadioPlayer1.currentMedia.getItemInfo("copyright") & vbCrLf & "Abstract: " & AxRadioPlayer1.currentMedia.getItemInfo("Abstract") & vbCrLf & "Bitrate: " & Val(AxRadioPlayer1.currentMedia.getItemInfo("Bitrate")) / 1000 & " " & "kbps" & vbCrLf & "Duration: " & AxRadioPlayer1.currentMedia.getItemInfo("duration").ToString)
+            Radioinformation = "Artist: " & AxRadioPlayer1.currentMedia.getItemInfo("Artist") & vbCrLf & "Title: " & AxRadioPlayer1.currentMedia.getItemInfo("Title") & vbCrLf & "Genre: " & AxRadioPlayer1.currentMedia.getItemInfo("WM/Genre") & vbCrLf & "Name: " & AxRadioPlayer1.currentMedia.getItemInfo("Name") & vbCrLf & "Author: " & AxRadioPlayer1.currentMedia.getItemInfo("author") & vbCrLf & "Album: " & AxRadioPlayer1.currentMedia.getItemInfo("Album") & vbCrLf & "Copyright: " & AxRadioPlayer1.currentMedia.getItemInfo("copyright") & vbCrLf & "Abstract: " & AxRadioPlayer1.currentMedia.getItemInfo("Abstract") & vbCrLf & "Bitrate: " & Val(AxRadioPlayer1.currentMedia.getItemInfo("Bitrate")) / 1000 & " " & "kbps" & vbCrLf & "Duration: " & AxRadioPlayer1.currentMedia.getItemInfo("duration")
         Else
             Radioinformation = "" 'leerstellen weil überflüssig
         End If
